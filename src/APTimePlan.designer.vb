@@ -103,8 +103,10 @@ Partial Class APTimePlan
         '
         'Series1
         '
+        Series1.ArgumentDataMember = "MeasureDescription"
         Series1.Name = "Series 1"
         Series1.View = SideBySideGanttSeriesView2
+        Series1.ValueDataMembersSerializable = "EstimatedProjectStart;EstimatedProjectEnd"
         Series1.ValueScaleType = DevExpress.XtraCharts.ScaleType.DateTime
         RangeBarSeriesLabel2.Kind = DevExpress.XtraCharts.RangeBarLabelKind.Auto
         RangeBarSeriesLabel2.Position = DevExpress.XtraCharts.RangeBarLabelPosition.Bottom
@@ -112,8 +114,10 @@ Partial Class APTimePlan
         '
         'Series2
         '
+        Series2.ArgumentDataMember = "MeasureDescription"
         Series2.Name = "Series 2"
         Series2.View = SideBySideGanttSeriesView3
+        Series2.ValueDataMembersSerializable = "EstimatedProjectStart;ImplementedDate"
         Series2.ValueScaleType = DevExpress.XtraCharts.ScaleType.DateTime
         Me.XrTimeTableChart.SeriesSerializable = New DevExpress.XtraCharts.Series() {Series1, Series2}
         Me.XrTimeTableChart.SeriesTemplate.View = SideBySideGanttSeriesView1

@@ -41,7 +41,7 @@ Public Class AUDistributionOfAnswersChart
         Me.lblChartHeader = New DevExpress.XtraReports.UI.XRLabel()
         Me.ReportHeader = New DevExpress.XtraReports.UI.ReportHeaderBand()
         Me.chartAllAnswers = New DevExpress.XtraReports.UI.XRChart()
-        Me.DsAnalysisDistributionOfAnswersChart1 = New TorveTo.ReportLibrary.dsAnalysisDistributionOfAnswersChart()
+        Me.DsAnalysisDistributionOfAnswersChart1 = New TorveTo.ReportLibrary.dsAnalysisAnswerDiagram()
         CType(Me.chartAllAnswers, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(XyDiagram1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Series1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -178,5 +178,5 @@ Public Class AUDistributionOfAnswersChart
     ''' height. The three series take the palette colours in order.
     ''' </summary>
     Friend WithEvents chartAllAnswers As DevExpress.XtraReports.UI.XRChart
-    Friend WithEvents DsAnalysisDistributionOfAnswersChart1 As dsAnalysisDistributionOfAnswersChart
+    Friend WithEvents DsAnalysisDistributionOfAnswersChart1 As dsAnalysisAnswerDiagram
 End Class
