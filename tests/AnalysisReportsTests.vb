@@ -1,16 +1,6 @@
 ''' <summary>The reports on dsAnalysisAnswers, exported as a caller exports them.</summary>
 Public Class AnalysisReportsTests
 
-    ''' <summary>Asserts that the texts stand on the page in this order.</summary>
-    Private Shared Sub AssertInOrder(ByVal page As String, ParamArray texts As String())
-        Dim at As Integer = -1
-        For Each text As String In texts
-            Dim found As Integer = page.IndexOf(">" & text & "<", at + 1)
-            Assert.True(found > at, text & " is missing or out of order")
-            at = found
-        Next
-    End Sub
-
     <Fact>
     Public Sub AUAnalysisChaptersListsEachChapterWithOnlyItsOwnSections()
         Dim report As New AUAnalysisChapters()

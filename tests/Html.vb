@@ -17,4 +17,14 @@ Module Html
         Return If(match.Success, Net.WebUtility.HtmlDecode(match.Groups(1).Value), Nothing)
     End Function
 
+    ''' <summary>Asserts that elements holding these texts stand on the page in this order.</summary>
+    Sub AssertInOrder(ByVal page As String, ParamArray texts As String())
+        Dim at As Integer = -1
+        For Each text As String In texts
+            Dim found As Integer = page.IndexOf(">" & Net.WebUtility.HtmlEncode(text) & "<", at + 1)
+            Assert.True(found > at, text & " is missing or out of order")
+            at = found
+        Next
+    End Sub
+
 End Module
