@@ -192,7 +192,7 @@ Partial Class APCosts
         'XrTableCell20
         '
         Me.XrTableCell20.Borders = CType((DevExpress.XtraPrinting.BorderSide.Right Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
-        Me.XrTableCell20.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "RiskMeasures.MeasureDescription")})
+        Me.XrTableCell20.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ActionPlanLines.MeasureDescription")})
         Me.XrTableCell20.Name = "XrTableCell20"
         Me.XrTableCell20.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         resources.ApplyResources(Me.XrTableCell20, "XrTableCell20")
@@ -200,7 +200,7 @@ Partial Class APCosts
         'XrTableCellBEY1
         '
         Me.XrTableCellBEY1.Borders = CType((DevExpress.XtraPrinting.BorderSide.Right Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
-        Me.XrTableCellBEY1.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "RiskMeasures.BEY1", "{0:n0}")})
+        Me.XrTableCellBEY1.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ActionPlanLines.BEY1", "{0:n0}")})
         Me.XrTableCellBEY1.Name = "XrTableCellBEY1"
         Me.XrTableCellBEY1.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         resources.ApplyResources(Me.XrTableCellBEY1, "XrTableCellBEY1")
@@ -208,7 +208,7 @@ Partial Class APCosts
         'XrTableCellBEY2
         '
         Me.XrTableCellBEY2.Borders = CType((DevExpress.XtraPrinting.BorderSide.Right Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
-        Me.XrTableCellBEY2.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "RiskMeasures.BEY2", "{0:n0}")})
+        Me.XrTableCellBEY2.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ActionPlanLines.BEY2", "{0:n0}")})
         Me.XrTableCellBEY2.Name = "XrTableCellBEY2"
         Me.XrTableCellBEY2.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         resources.ApplyResources(Me.XrTableCellBEY2, "XrTableCellBEY2")
@@ -216,7 +216,7 @@ Partial Class APCosts
         'XrTableCellBEY3
         '
         Me.XrTableCellBEY3.Borders = CType((DevExpress.XtraPrinting.BorderSide.Right Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
-        Me.XrTableCellBEY3.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "RiskMeasures.BEY3", "{0:n0}")})
+        Me.XrTableCellBEY3.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ActionPlanLines.BEY3", "{0:n0}")})
         Me.XrTableCellBEY3.Name = "XrTableCellBEY3"
         Me.XrTableCellBEY3.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         resources.ApplyResources(Me.XrTableCellBEY3, "XrTableCellBEY3")
@@ -224,7 +224,7 @@ Partial Class APCosts
         'XrTableCellBEY4
         '
         Me.XrTableCellBEY4.Borders = CType((DevExpress.XtraPrinting.BorderSide.Right Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
-        Me.XrTableCellBEY4.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "RiskMeasures.BEY4", "{0:n0}")})
+        Me.XrTableCellBEY4.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ActionPlanLines.BEY4", "{0:n0}")})
         Me.XrTableCellBEY4.Name = "XrTableCellBEY4"
         Me.XrTableCellBEY4.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         resources.ApplyResources(Me.XrTableCellBEY4, "XrTableCellBEY4")
@@ -232,7 +232,7 @@ Partial Class APCosts
         'XrTableCellBEY5
         '
         Me.XrTableCellBEY5.Borders = CType((DevExpress.XtraPrinting.BorderSide.Right Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
-        Me.XrTableCellBEY5.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "RiskMeasures.BEY5", "{0:n0}")})
+        Me.XrTableCellBEY5.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ActionPlanLines.BEY5", "{0:n0}")})
         Me.XrTableCellBEY5.Name = "XrTableCellBEY5"
         Me.XrTableCellBEY5.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         resources.ApplyResources(Me.XrTableCellBEY5, "XrTableCellBEY5")
@@ -248,7 +248,7 @@ Partial Class APCosts
         'XrPicIsImplemented
         '
         Me.XrPicIsImplemented.BorderWidth = 0
-        Me.XrPicIsImplemented.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Tag", Nothing, "ActionPlanLines.IsImplemented"), New DevExpress.XtraReports.UI.XRBinding("Image", Nothing, "RiskMeasures.IsImplemented")})
+        Me.XrPicIsImplemented.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Tag", Nothing, "ActionPlanLines.IsImplemented"), New DevExpress.XtraReports.UI.XRBinding("Image", Nothing, "ActionPlanLines.IsImplemented")})
         Me.XrPicIsImplemented.Image = CType(resources.GetObject("XrPicIsImplemented.Image"), System.Drawing.Image)
         resources.ApplyResources(Me.XrPicIsImplemented, "XrPicIsImplemented")
         Me.XrPicIsImplemented.Name = "XrPicIsImplemented"
@@ -266,8 +266,8 @@ Partial Class APCosts
         'APCosts
         '
         Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.Detail, Me.BottomMargin, Me.TopMargin, Me.GroupHeader1, Me.GroupFooter1})
-        Me.DataMember = "RiskMeasures"
-        Me.DataSource = Me.DsAPFull1
+        Me.DataMember = "ActionPlanLines"
+        Me.DataSource = Me.DsActionPlanReport1
         Me.Landscape = True
         Me.Margins = New System.Drawing.Printing.Margins(100, 100, 140, 67)
         Me.PageHeight = 827

@@ -249,7 +249,7 @@ Partial Class APMeasureCosts
         'APMeasureCosts
         '
         Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.Detail, Me.BottomMargin, Me.TopMargin, Me.GroupHeader1, Me.GroupHeader2})
-        Me.DataMember = "AnswerDeficiencies"
+        Me.DataMember = "APLines"
         Me.DataSource = Me.DsAPFull1
         resources.ApplyResources(Me, "$this")
         Me.Version = "12.2"

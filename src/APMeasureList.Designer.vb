@@ -234,7 +234,7 @@ Partial Class APMeasureList
         '
         Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.Detail, Me.BottomMargin, Me.TopMargin, Me.ReportHeader, Me.DetailReport, Me.GroupHeader1})
         resources.ApplyResources(Me, "$this")
-        Me.DataMember = "AnswerDeficiencies"
+        Me.DataMember = "DeficiencyValueList"
         Me.DataSource = Me.DsAPFull1
         Me.Version = "12.2"
         Me.Controls.SetChildIndex(Me.GroupHeader1, 0)

@@ -9,7 +9,7 @@ Partial Public Class dsAPFull
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function AddDeficiencyValueListRow(ByVal DeficiencyIndex As Integer, ByVal DeficiencyText As String) As DeficiencyValueListRow
+        Public Overloads Function AddDeficiencyValueListRow(ByVal DeficiencyIndex As Integer, ByVal DeficiencyText As String) As DeficiencyValueListRow
             Dim rowDeficiencyValueListRow As DeficiencyValueListRow = CType(Me.NewRow,DeficiencyValueListRow)
             Dim columnValuesArray() As Object = New Object() {DeficiencyIndex, DeficiencyText}
             rowDeficiencyValueListRow.ItemArray = columnValuesArray
