@@ -79,12 +79,7 @@ Public Class DsAPFullTests
     Public Sub WriteXmlAndReadXmlKeepRowsAndRelations()
         Dim data As dsAPFull = Sample()
         data.APLines.FindByAPLineID(100).SetAPLineFollowUpNull()
-        Dim copy As New dsAPFull()
-        Using stream As New MemoryStream()
-            data.WriteXml(stream)
-            stream.Position = 0
-            copy.ReadXml(stream)
-        End Using
+        Dim copy As dsAPFull = DataSetsTests.RoundTrip(data)
 
         Assert.Equal(2, copy.DeficiencyValueList.Count)
         Assert.Equal(4, copy.Tables.Count)

@@ -72,12 +72,7 @@ Public Class DsAnalysisAnswersTests
         Dim data As dsAnalysisAnswers = Build()
         data.Categories(0).SetCategoryNameNull()
 
-        Dim copy As New dsAnalysisAnswers()
-        Using stream As New MemoryStream()
-            data.WriteXml(stream)
-            stream.Position = 0
-            copy.ReadXml(stream)
-        End Using
+        Dim copy As dsAnalysisAnswers = DataSetsTests.RoundTrip(data)
 
         Assert.Equal({9, 3}, copy.Deficiencies.Select(Function(d) d.RiskValue))
         Assert.Equal(GetType(Integer), copy.Deficiencies.RiskValueColumn.DataType)

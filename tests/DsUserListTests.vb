@@ -114,12 +114,7 @@ Public Class DsUserListTests
         Dim data As dsUserList = Build()
         data.Users.FindByUserID(2).SetUserCommentNull()
 
-        Dim copy As New dsUserList()
-        Using stream As New MemoryStream()
-            data.WriteXml(stream)
-            stream.Position = 0
-            copy.ReadXml(stream)
-        End Using
+        Dim copy As dsUserList = DataSetsTests.RoundTrip(data)
 
         Assert.Equal({2, 2, 2, 2, 3, 1}, {copy.Departments.Count, copy.Roles.Count, copy.Users.Count, copy.UserGroups.Count, copy.UserGroupMap.Count, copy.UsersGroupsHierarchy.Count})
         AssertRelations(copy)
