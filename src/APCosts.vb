@@ -12,15 +12,23 @@ Public Class APCosts
         ' starts with a minus sign.
         If Not cell.Text Is Nothing AndAlso cell.Text.ToString().StartsWith("-") Then
             cell.ForeColor = Drawing.Color.Red
+        Else
+            cell.ForeColor = Drawing.Color.Empty
         End If
     End Sub
+
+    ' The designer's icon, put back for an implemented measure after a row that cleared it.
+    Private implementedImage As Drawing.Image
 
     Private Sub XrPicIsImplemented_BeforePrint(ByVal sender As Object, ByVal e As PrintEventArgs) Handles XrPicIsImplemented.BeforePrint
         Dim pic As XRPictureBox = CType(sender, XRPictureBox)
         ' Tag holds ActionPlanLines.IsImplemented; a missing value or "-" clears the image, so the
         ' icon prints only for measures marked implemented.
+        If implementedImage Is Nothing Then implementedImage = pic.Image
         If pic.Tag Is Nothing OrElse pic.Tag = "-" Then
             pic.Image = Nothing
+        Else
+            pic.Image = implementedImage
         End If
     End Sub
 End Class

@@ -16,6 +16,8 @@ Public Class APMeasureCosts
             ' Checks the text after {0:n} formatting, so a cost such as -12.50 prints in red.
             If cell.Text.ToString().StartsWith("-") Then
                 cell.ForeColor = Color.Red
+            Else
+                cell.ForeColor = Color.Empty
             End If
         End If
     End Sub

@@ -10,18 +10,18 @@ Public Class ActionPlanReportsTests
     Public Sub APCostsPrintsLinesByCostSummaryWithNegativeAmountsRedAndTheIconOnlyWhenImplemented()
         Dim report As New APCosts()
         Dim lines As dsActionPlanReport.ActionPlanLinesDataTable = CType(report.DataSource, dsActionPlanReport).ActionPlanLines
-        For Each line As Object() In {New Object() {"Signs", 100D, "-", "-50"}, New Object() {"Fence", 300D, "Yes", "20"}, New Object() {"Alarm", 200D, Nothing, "30"}}
+        For Each line As Object() In {New Object() {"Fence", 200D, "Yes", "20"}, New Object() {"Alarm", 100D, Nothing, "30"}, New Object() {"Signs", 300D, "-", "-50"}}
             lines.AddActionPlanLinesRow(1, 1, 1, 1, 0D, 0D, "", "", "", "", 1, #1/1/2026#, "", #1/1/2026#, "", CStr(line(0)), "", "", CDec(line(1)), 0, CStr(line(3)), "1", "2", "3", "4", #1/1/2026#, #1/1/2026#, "", "", CStr(line(2)), #1/1/2026#, "", "")
         Next
-        lines(2).SetIsImplementedNull()
+        lines(1).SetIsImplementedNull()
 
         Dim printed As List(Of String) = Rows(Export(report), "XrTableRow10")
-        Assert.Equal({"Fence", "Alarm", "Signs"}, printed.Select(Function(r) TextOf(r, "XrTableCell20")))
-        Assert.Equal({"20", "30", "-50"}, printed.Select(Function(r) TextOf(r, "XrTableCellBEY1")))
+        Assert.Equal({"Signs", "Fence", "Alarm"}, printed.Select(Function(r) TextOf(r, "XrTableCell20")))
+        Assert.Equal({"-50", "20", "30"}, printed.Select(Function(r) TextOf(r, "XrTableCellBEY1")))
         Assert.Equal("4", TextOf(printed(0), "XrTableCellBEY5"))
-        Assert.Equal({False, False, True}, printed.Select(Function(r) r.Contains("class=""XrTableCellBEY1"" style=""color:#FF0000""")))
+        Assert.Equal({True, False, False}, printed.Select(Function(r) r.Contains("class=""XrTableCellBEY1"" style=""color:#FF0000""")))
         Assert.False(printed.Any(Function(r) r.Contains("class=""XrTableCellBEY2"" style")))
-        Assert.Equal({True, False, False}, printed.Select(Function(r) r.Contains("<img class=""XrPicIsImplemented""")))
+        Assert.Equal({False, True, False}, printed.Select(Function(r) r.Contains("<img class=""XrPicIsImplemented""")))
     End Sub
 
     ''' <summary>A deficiency level with one answer, its measure and the measure's AP lines.</summary>

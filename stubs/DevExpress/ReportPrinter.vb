@@ -179,13 +179,12 @@ Namespace DevExpress.XtraReports.UI
             Next
         End Sub
 
-        ''' <summary>Binds, raises BeforePrint, renders; then restores what printing changed.</summary>
+        ''' <summary>
+        ''' Binds, raises BeforePrint, renders. What a handler sets stays on the control for the rows
+        ''' after, as in DevExpress; only the bindings are applied again.
+        ''' </summary>
         Private Sub PrintControl(ByVal control As XRControl)
-            Dim text As String = control.Text
-            Dim tag As Object = control.Tag
-            Dim foreColor As Color = control.ForeColor
             Dim picture As XRPictureBox = TryCast(control, XRPictureBox)
-            Dim image As Image = If(picture Is Nothing, Nothing, picture.Image)
             For Each binding As XRBinding In control.DataBindings
                 Dim value As Object = ValueOf(binding.DataMember)
                 Select Case binding.PropertyName
@@ -205,10 +204,6 @@ Namespace DevExpress.XtraReports.UI
             Next
             control.OnBeforePrint()
             Render(control)
-            control.Text = text
-            control.Tag = tag
-            control.ForeColor = foreColor
-            If picture IsNot Nothing Then picture.Image = image
         End Sub
 
         Private Sub Render(ByVal control As XRControl)
