@@ -10,7 +10,7 @@ Public Class APCosts
         Dim cell As XRTableCell = CType(sender, XRTableCell)
         ' One handler serves all five year cells; an amount counts as negative when its text
         ' starts with a minus sign.
-        If Not cell.Text Is Nothing AndAlso cell.Text.ToString().StartsWith("-") Then
+        If Not cell.Text Is Nothing AndAlso cell.Text.StartsWith("-") Then
             cell.ForeColor = Drawing.Color.Red
         Else
             cell.ForeColor = Drawing.Color.Empty

@@ -14,7 +14,7 @@ Public Class APMeasureCosts
         Dim cell As XRTableCell = CType(sender, XRTableCell)
         If Not cell.Text Is Nothing Then
             ' Checks the text after {0:n} formatting, so a cost such as -12.50 prints in red.
-            If cell.Text.ToString().StartsWith("-") Then
+            If cell.Text.StartsWith("-") Then
                 cell.ForeColor = Color.Red
             Else
                 cell.ForeColor = Color.Empty
